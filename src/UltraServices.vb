@@ -1,0 +1,167 @@
+Imports System.IO
+
+Public Class UltraServices
+    Public Shared Sub WarmUp() '' Compile all methods ''
+        Dim compile As String = SuperProtectData("Just For FUN!", "ashuz")
+        Dim compile_ As String = SuperDecodeData(compile, "ashuz")
+    End Sub
+
+    Public Shared Function DecodeDataFromPW(ByVal Target As String, ByVal Password As String) As String
+        Try
+            Dim r As String = ""
+            Dim Nil1 = Target.Substring(0, 1) '' Nil1 is completely useless ''
+            Dim digit_ready As String = Target.Substring(1)
+
+            Dim pw_digit_len As Integer = Val(SuperDecodeData(digit_ready.Substring(digit_ready.Length - 4, 4), "ashuz"))
+            Dim pw_sum As Integer = Val(SuperDecodeData(digit_ready.Substring(digit_ready.Length - 16, 12), "ashuz"))
+            Dim pw_len As Integer = pw_sum - pw_digit_len
+
+            Dim data_len As Integer = digit_ready.Length - (16 + (4 * pw_len))
+            Dim tmp_pw_ As String = SuperDecodeData(digit_ready.Substring(data_len, 4 * pw_len), "ashuz")
+
+            If Password = tmp_pw_ Then
+                Dim raw_data_ As String = digit_ready.Substring(0, data_len)
+                Dim raw_data_1 As String = raw_data_.Substring(0, raw_data_.Length / 2)
+                Dim raw_data_2 As String = raw_data_.Substring(raw_data_.Length / 2)
+                Dim data As String = raw_data_2 & raw_data_1
+                Dim RESULT__ As String = SuperDecodeData(data, "ashuz")
+                r = RESULT__
+            Else
+                Throw New Exception("Wrong Password.")
+            End If
+
+            Return r
+        Catch ex As Exception
+            Throw New Exception("The file / data is damaged.")
+        End Try
+    End Function
+
+    Public Shared Function EncryptWithPassword(ByVal Target As String, ByVal Password As String) As String
+        Dim r As String = ""
+        If Target = "" Then
+            Throw New Exception("The Target text cannot be empty.")
+        End If
+        If Password = "" Then
+            Throw New Exception("The password cannot be empty.")
+        End If
+
+        If Not Target = "" Then
+            If Not Password = "" Then
+                'digit = pw length
+                'sumAint = rand.number + pw length, padded to follow the digit part's format
+                Dim digit As String = CStr(Password.Length)
+                Dim sum As Integer = 0
+                Dim digit_ready As String = ""
+                Dim data As String = ""
+                Dim Code_ReadyData As String = ""
+                Dim tmp_pw As String = ""
+                Dim rand_ As Random = New Random
+                sum = rand_.Next(0, 9)
+                Dim sumAint As Integer = sum + CDbl(digit)
+                Dim digit_len As Integer = 3
+                Dim digit_format_ As Integer = sumAint.ToString.Length
+
+                If digit_format_ = 1 Then
+                    digit_ready = "00" & sumAint.ToString
+                ElseIf digit_format_ = 2 Then
+                    digit_ready = "0" & sumAint.ToString
+                ElseIf digit_format_ = 3 Then
+                    digit_ready = sumAint.ToString
+                End If
+
+                tmp_pw = Password & digit_ready & sum.ToString
+
+                Dim protected_Data As String = SuperProtectData(Target, "ashuz")
+                Dim protected_data_1 As String = protected_Data.Substring(0, protected_Data.Length / 2)
+                Dim protected_data_2 As String = protected_Data.Substring(protected_Data.Length / 2)
+                data = protected_data_2 & protected_data_1
+                Dim Code_ReadyPw As String = SuperProtectData(tmp_pw, "ashuz")
+                Code_ReadyData = My.Settings.cver & data & Code_ReadyPw
+                r = Code_ReadyData
+            End If
+        End If
+
+        Return r
+    End Function
+    Public Shared Function ReadAllEncryptedData(ByVal Path As String, ByVal Args As String) As String
+        Dim r As String = ""
+        Try
+            Dim FileData As String = File.ReadAllText(Path)
+            Dim u As String = SuperDecodeData(FileData, Args)
+            r = u
+
+        Catch ex As Exception
+        End Try
+
+        Return r
+    End Function
+    Public Shared Function SuperProtectData(ByVal Target As String, ByVal Args As String) As String
+        Dim r As String = ""
+        If Target = "" Then
+            Throw New Exception("The Target text cannot be empty.")
+        End If
+        If Not Args = "ashuz" Then
+            Throw New Exception("Unknown error occured.")
+        End If
+
+        Dim Encrypted_SplittedData As String = ""
+
+        If Not Target.Length = 0 And Args = "ashuz" Then
+            Dim charray_data As Char() = Target.ToCharArray
+            Dim count As Integer
+            For count = 0 To charray_data.Length - 1
+                Dim ThisChar As String = charray_data(count)
+                Dim AsciiCode As Integer = Asc(ThisChar)
+                Dim code As String = ""
+
+
+                If AsciiCode = 63 Then
+                    code = "\:/" & ThisChar
+                Else
+                    code = My.Settings.cryPlist.Item(AsciiCode)
+                End If
+
+                Encrypted_SplittedData = Encrypted_SplittedData & code
+            Next
+        End If
+        '' Encrypt everything into these unreadable data, might as well work with them without understanding how ;) ''
+
+        r = Encrypted_SplittedData
+        Return r
+    End Function
+    Public Shared Function SuperDecodeData(ByVal Target As String, ByVal Args As String) As String
+        Dim r As String = ""
+
+        If Target = "" Then
+            Throw New Exception("The Target text cannot be empty.")
+        End If
+        If Not Args = "ashuz" Then
+            Throw New Exception("Unknown error occured.")
+        End If
+        If Args = "ashuz" Then
+            Dim WarIsNeverChanging As New List(Of String)
+
+            For Each data As String In My.Settings.cryPlist
+                WarIsNeverChanging.Add(data)
+            Next
+            Dim ListToDecode As New List(Of String)
+            Dim count As Integer
+            For count = 0 To Target.Length - 1 Step 4
+                ListToDecode.Add(Target.Substring(count, 4))
+            Next
+            For Each en_data As String In ListToDecode
+                Dim AsciiCode_ As String
+                If en_data.StartsWith("\:/") Then
+                    AsciiCode_ = en_data.Substring(3, 1)
+                Else
+                    Dim Code_Ready_ As Integer = WarIsNeverChanging.IndexOf(en_data)
+                    AsciiCode_ = Chr(Code_Ready_)
+                End If
+
+                r = r & AsciiCode_
+            Next
+        End If
+        Return r
+    End Function
+
+End Class
