@@ -31,7 +31,7 @@ Public Class UltraServices
             End If
 
             Return r
-        Catch ex As Exception
+        Catch ex As Exception When ex.Message <> "Wrong Password."
             Throw New Exception("The file / data is damaged.")
         End Try
     End Function
