@@ -3,13 +3,12 @@ Imports System.IO
 Public Class UltraServices
     Public Shared Sub WarmUp() '' Compile all methods ''
         Dim compile As String = SuperProtectData("Just For FUN!", "ashuz")
-        Dim compile_ As String = SuperDecodeData(compile, "ashuz")
+        SuperDecodeData(compile, "ashuz")
     End Sub
 
     Public Shared Function DecodeDataFromPW(ByVal Target As String, ByVal Password As String) As String
         Try
             Dim r As String = ""
-            Dim Nil1 = Target.Substring(0, 1) '' Nil1 is completely useless ''
             Dim digit_ready As String = Target.Substring(1)
 
             Dim pw_digit_len As Integer = Val(SuperDecodeData(digit_ready.Substring(digit_ready.Length - 4, 4), "ashuz"))
@@ -24,8 +23,7 @@ Public Class UltraServices
                 Dim raw_data_1 As String = raw_data_.Substring(0, raw_data_.Length / 2)
                 Dim raw_data_2 As String = raw_data_.Substring(raw_data_.Length / 2)
                 Dim data As String = raw_data_2 & raw_data_1
-                Dim RESULT__ As String = SuperDecodeData(data, "ashuz")
-                r = RESULT__
+                r = SuperDecodeData(data, "ashuz")
             Else
                 Throw New Exception("Wrong Password.")
             End If
@@ -47,18 +45,14 @@ Public Class UltraServices
 
         If Not Target = "" Then
             If Not Password = "" Then
-                'digit = pw length
                 'sumAint = rand.number + pw length, padded to follow the digit part's format
-                Dim digit As String = CStr(Password.Length)
                 Dim sum As Integer = 0
                 Dim digit_ready As String = ""
                 Dim data As String = ""
-                Dim Code_ReadyData As String = ""
                 Dim tmp_pw As String = ""
                 Dim rand_ As Random = New Random
                 sum = rand_.Next(0, 9)
-                Dim sumAint As Integer = sum + CDbl(digit)
-                Dim digit_len As Integer = 3
+                Dim sumAint As Integer = sum + Password.Length
                 Dim digit_format_ As Integer = sumAint.ToString.Length
 
                 If digit_format_ = 1 Then
@@ -76,8 +70,7 @@ Public Class UltraServices
                 Dim protected_data_2 As String = protected_Data.Substring(protected_Data.Length / 2)
                 data = protected_data_2 & protected_data_1
                 Dim Code_ReadyPw As String = SuperProtectData(tmp_pw, "ashuz")
-                Code_ReadyData = My.Settings.cver & data & Code_ReadyPw
-                r = Code_ReadyData
+                r = My.Settings.cver & data & Code_ReadyPw
             End If
         End If
 
@@ -87,8 +80,7 @@ Public Class UltraServices
         Dim r As String = ""
         Try
             Dim FileData As String = File.ReadAllText(Path)
-            Dim u As String = SuperDecodeData(FileData, Args)
-            r = u
+            r = SuperDecodeData(FileData, Args)
 
         Catch ex As Exception
         End Try
