@@ -9,19 +9,19 @@ Public Class UltraServices
     Public Shared Function DecodeDataFromPW(ByVal Target As String, ByVal Password As String) As String
         Try
             Dim r As String = ""
-            Dim digit_ready As String = Target.Substring(1)
+            Dim locked_data As String = Target.Substring(1)
 
-            Dim pw_digit_len As Integer = Val(SuperDecodeData(digit_ready.Substring(digit_ready.Length - 4, 4), "ashuz"))
-            Dim pw_sum As Integer = Val(SuperDecodeData(digit_ready.Substring(digit_ready.Length - 16, 12), "ashuz"))
-            Dim pw_len As Integer = pw_sum - pw_digit_len
+            Dim pw_rand As Integer = Val(SuperDecodeData(locked_data.Substring(locked_data.Length - 4, 4), "ashuz"))
+            Dim pw_sum As Integer = Val(SuperDecodeData(locked_data.Substring(locked_data.Length - 16, 12), "ashuz"))
+            Dim pw_len As Integer = pw_sum - pw_rand
 
-            Dim data_len As Integer = digit_ready.Length - (16 + (4 * pw_len))
-            Dim tmp_pw_ As String = SuperDecodeData(digit_ready.Substring(data_len, 4 * pw_len), "ashuz")
+            Dim data_len As Integer = locked_data.Length - (16 + (4 * pw_len))
+            Dim tmp_pw As String = SuperDecodeData(locked_data.Substring(data_len, 4 * pw_len), "ashuz")
 
-            If Password = tmp_pw_ Then
-                Dim raw_data_ As String = digit_ready.Substring(0, data_len)
-                Dim raw_data_1 As String = raw_data_.Substring(0, raw_data_.Length / 2)
-                Dim raw_data_2 As String = raw_data_.Substring(raw_data_.Length / 2)
+            If Password = tmp_pw Then
+                Dim raw_data As String = locked_data.Substring(0, data_len)
+                Dim raw_data_1 As String = raw_data.Substring(0, raw_data.Length / 2)
+                Dim raw_data_2 As String = raw_data.Substring(raw_data.Length / 2)
                 Dim data As String = raw_data_2 & raw_data_1
                 r = SuperDecodeData(data, "ashuz")
             Else
@@ -45,25 +45,25 @@ Public Class UltraServices
 
         If Not Target = "" Then
             If Not Password = "" Then
-                'sumAint = rand.number + pw length, padded to follow the digit part's format
-                Dim sum As Integer = 0
+                'pw_sum = random number + pw length, padded to follow the digit part's format
+                Dim pw_rand As Integer = 0
                 Dim digit_ready As String = ""
                 Dim data As String = ""
                 Dim tmp_pw As String = ""
-                Dim rand_ As Random = New Random
-                sum = rand_.Next(0, 9)
-                Dim sumAint As Integer = sum + Password.Length
-                Dim digit_format_ As Integer = sumAint.ToString.Length
+                Dim rand As Random = New Random
+                pw_rand = rand.Next(0, 9)
+                Dim pw_sum As Integer = pw_rand + Password.Length
+                Dim digit_format As Integer = pw_sum.ToString.Length
 
-                If digit_format_ = 1 Then
-                    digit_ready = "00" & sumAint.ToString
-                ElseIf digit_format_ = 2 Then
-                    digit_ready = "0" & sumAint.ToString
-                ElseIf digit_format_ = 3 Then
-                    digit_ready = sumAint.ToString
+                If digit_format = 1 Then
+                    digit_ready = "00" & pw_sum.ToString
+                ElseIf digit_format = 2 Then
+                    digit_ready = "0" & pw_sum.ToString
+                ElseIf digit_format = 3 Then
+                    digit_ready = pw_sum.ToString
                 End If
 
-                tmp_pw = Password & digit_ready & sum.ToString
+                tmp_pw = Password & digit_ready & pw_rand.ToString
 
                 Dim protected_Data As String = SuperProtectData(Target, "ashuz")
                 Dim protected_data_1 As String = protected_Data.Substring(0, protected_Data.Length / 2)
@@ -131,10 +131,10 @@ Public Class UltraServices
             Throw New Exception("Unknown error occured.")
         End If
         If Args = "ashuz" Then
-            Dim WarIsNeverChanging As New List(Of String)
+            Dim CodeTable As New List(Of String)
 
             For Each data As String In My.Settings.cryPlist
-                WarIsNeverChanging.Add(data)
+                CodeTable.Add(data)
             Next
             Dim ListToDecode As New List(Of String)
             Dim count As Integer
@@ -142,15 +142,15 @@ Public Class UltraServices
                 ListToDecode.Add(Target.Substring(count, 4))
             Next
             For Each en_data As String In ListToDecode
-                Dim AsciiCode_ As String
+                Dim ThisChar As String
                 If en_data.StartsWith("\:/") Then
-                    AsciiCode_ = en_data.Substring(3, 1)
+                    ThisChar = en_data.Substring(3, 1)
                 Else
-                    Dim Code_Ready_ As Integer = WarIsNeverChanging.IndexOf(en_data)
-                    AsciiCode_ = Chr(Code_Ready_)
+                    Dim AsciiCode As Integer = CodeTable.IndexOf(en_data)
+                    ThisChar = Chr(AsciiCode)
                 End If
 
-                r = r & AsciiCode_
+                r = r & ThisChar
             Next
         End If
         Return r
